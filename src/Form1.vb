@@ -153,7 +153,7 @@ Public Class Form1
     End Sub
 
     Private Sub Virgül_Click_1(sender As Object, e As EventArgs) Handles Virgül.Click
-        sayi1 = CDbl(TextBox1.Text)
+        Dim sayi1 As Double = CDbl(TextBox1.Text)
 
         ' The round trip through CDbl normalises the text, so "007" becomes "7,".
         TextBox1.Text = sayi1 & "," & ""
