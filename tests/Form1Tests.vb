@@ -1,0 +1,146 @@
+Public Class Form1Tests
+
+    ''' <summary>
+    ''' The main window as the program makes it: the default instance of Form1, made anew for each
+    ''' test and shown, since a button clicks only on a shown form. Numbers are read and written in
+    ''' tr-TR, as the README's start command runs the program.
+    ''' </summary>
+    Private Shared Function AnaPencere(Optional gosterilsin As Boolean = True) As Form1
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("tr-TR")
+        Fly_Hesap_Makine.My.MyProject.Forms.Form1 = Nothing
+        Dim ana = Fly_Hesap_Makine.My.MyProject.Forms.Form1
+        If gosterilsin Then ana.Show()
+        Return ana
+    End Function
+
+    Private Shared Sub Bas(ParamArray dugmeler As Button())
+        For Each dugme In dugmeler
+            dugme.PerformClick()
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub StartKeepsTheCalculatorRunning()
+        Using program = Diagnostics.Process.Start(New Uri(GetType(Form1).Assembly.CodeBase).LocalPath)
+            Assert.False(program.WaitForExit(5000))
+            program.Kill()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EachDigitReplacesALoneZeroThenAppends()
+        Dim ana = AnaPencere()
+        Dim rakamlar = {ana.Zerox, ana.Shereba, ana.Plouw, ana.Ouzratch, ana.İllevas, ana.Utran, ana.Avaxa, ana.Chowa, ana.Ehtevge, ana.Huo}
+        For rakam = 0 To 9
+            ana.TextBox1.Text = "0"
+            Bas(rakamlar(rakam), rakamlar(rakam))
+            Assert.Equal(If(rakam = 0, "0", rakam & rakam), ana.TextBox1.Text)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub OperatorsShowTheSumAndKeepTheResultForTheNext()
+        Dim ana = AnaPencere()
+        Bas(ana.Chowa, ana.Y, ana.Plouw)
+        Assert.False(ana.M.Enabled OrElse ana.Z.Enabled)
+        Assert.True(ana.X.Enabled AndAlso ana.Y.Enabled)
+        Bas(ana.Eşittir)
+        Assert.Equal("7 - 2 = 5", ana.Label1.Text)
+        Assert.True(ana.M.Enabled AndAlso ana.Z.Enabled)
+        Bas(ana.M, ana.Chowa, ana.Eşittir)
+        Assert.Equal("5 * 7 = 35", ana.Label1.Text)
+        Bas(ana.Z, ana.Plouw, ana.Eşittir)
+        Assert.Equal("35 / 2 = 17,5" & vbCrLf & "Kalan: 1", ana.Label1.Text)
+        Bas(ana.X, ana.Utran, ana.Eşittir)
+        Assert.Equal("17,5 + 5 = 22,5", ana.Label1.Text)
+        Assert.Equal("22,5", ana.TextBox1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub DividingByZeroGivesInfinityAndNaN()
+        Dim ana = AnaPencere()
+        Bas(ana.Chowa, ana.Z, ana.Zerox, ana.Eşittir)
+        Assert.Equal(CStr(Double.PositiveInfinity), ana.TextBox1.Text)
+        Assert.Equal("7 / 0 = " & Double.PositiveInfinity & vbCrLf & "Kalan: " & Double.NaN, ana.Label1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub CommaInTheSecondNumberKeepsTheFirstAndUnlocks()
+        Dim ana = AnaPencere()
+        Bas(ana.Shereba, ana.Plouw, ana.X, ana.Ouzratch, ana.Virgül)
+        Assert.Equal("3,", ana.TextBox1.Text)
+        Assert.True(ana.M.Enabled AndAlso ana.Z.Enabled)
+        Bas(ana.Utran, ana.Eşittir)
+        Assert.Equal("15,5", ana.TextBox1.Text)
+        Assert.Equal("12 + 3,5 = 15,5", ana.Label1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub HalfWorksOnTheWholeNumber()
+        Dim ana = AnaPencere()
+        Bas(ana.Utran, ana.Yarı2)
+        Assert.Equal("2,5", ana.TextBox1.Text)
+        Bas(ana.Yarı2)
+        Assert.Equal("1", ana.TextBox1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub PiPutsPiInTheBox()
+        Dim ana = AnaPencere()
+        Bas(ana.Pi)
+        Assert.Equal("3,14159265358979", ana.TextBox1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub SilClearsTheNumbersAndKeepsTheOperator()
+        Dim ana = AnaPencere()
+        Bas(ana.Chowa, ana.X, ana.Plouw, ana.Eşittir, ana.Pa5)
+        Assert.Equal("", ana.TextBox1.Text)
+        Assert.Equal("", ana.Label1.Text)
+        Bas(ana.Utran, ana.Eşittir)
+        Assert.Equal("0 + 5 = 5", ana.Label1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub PressingOnTheToolbarReleasesItsCapture()
+        Dim ana = AnaPencere()
+        ana.ToolStrip1.Capture = True
+        GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ana.ToolStrip1, {New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0)})
+        Assert.False(ana.ToolStrip1.Capture)
+    End Sub
+
+    ''' <summary>
+    ''' Without a window manager Mono cannot minimise a shown window, so this one is not shown; the
+    ''' toolbar's buttons click all the same.
+    ''' </summary>
+    <Fact>
+    Public Sub ToolbarButtonsMinimiseAndClose()
+        Dim ana = AnaPencere(gosterilsin:=False)
+        ana.ToolStripButton2.PerformClick()
+        Assert.Equal(FormWindowState.Minimized, ana.WindowState)
+        ana.ToolStripButton1.PerformClick()
+        Assert.True(ana.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub TemalarOpensThemesThatColourTheMainWindow()
+        Dim ana = AnaPencere()
+        Bas(ana.Bef4)
+        Dim temalar = Fly_Hesap_Makine.My.MyProject.Forms.Form2
+        Assert.True(temalar.Visible)
+        Bas(temalar.Button2)
+        Assert.Equal(Color.Navy, ana.BackColor)
+        Assert.True(temalar.Visible)
+        temalar.Close()
+    End Sub
+
+    <Fact>
+    Public Sub YardimOpensTheHelpText()
+        Dim ana = AnaPencere()
+        Bas(ana.Bef3)
+        Dim yardim = Fly_Hesap_Makine.My.MyProject.Forms.Form3
+        Assert.True(yardim.Visible)
+        Assert.Contains("Kalan", yardim.TextBox1.Text)
+        yardim.Close()
+    End Sub
+End Class
