@@ -72,9 +72,8 @@ Public Class Form1
 
     Private Sub X_Click(sender As Object, e As EventArgs) Handles X.Click
         isaret = "arti"
-        ' CDbl parses with the current culture and throws on an empty box, such as the one left by
-        ' a previous operator press.
-        sayi1 = CDbl(TextBox1.Text)
+        ' An empty box, such as the one left by a previous operator press, keeps the first operand.
+        If TextBox1.Text <> "" Then sayi1 = CDbl(TextBox1.Text)
         Label1.Text = sayi1 & " + "
 
         TextBox1.Text = ""
@@ -85,7 +84,7 @@ Public Class Form1
 
     Private Sub Y_Click_1(sender As Object, e As EventArgs) Handles Y.Click
         isaret = "eksi"
-        sayi1 = CDbl(TextBox1.Text)
+        If TextBox1.Text <> "" Then sayi1 = CDbl(TextBox1.Text)
         Label1.Text = sayi1 & " - "
 
         TextBox1.Text = ""
@@ -96,7 +95,7 @@ Public Class Form1
 
     Private Sub M_Click_1(sender As Object, e As EventArgs) Handles M.Click
         isaret = "çarpı"
-        sayi1 = CDbl(TextBox1.Text)
+        If TextBox1.Text <> "" Then sayi1 = CDbl(TextBox1.Text)
         Label1.Text = sayi1 & " * "
 
         TextBox1.Text = ""
@@ -106,7 +105,7 @@ Public Class Form1
 
     Private Sub Z_Click_1(sender As Object, e As EventArgs) Handles Z.Click
         isaret = "bölme"
-        sayi1 = CDbl(TextBox1.Text)
+        If TextBox1.Text <> "" Then sayi1 = CDbl(TextBox1.Text)
         Label1.Text = sayi1 & " / "
 
         TextBox1.Text = ""
@@ -118,7 +117,7 @@ Public Class Form1
         M.Enabled = True
         Z.Enabled = True
 
-        sayi2 = CDbl(TextBox1.Text)
+        If TextBox1.Text <> "" Then sayi2 = CDbl(TextBox1.Text)
 
         If isaret = "arti" Then
             sonuc = sayi1 + sayi2
@@ -153,10 +152,12 @@ Public Class Form1
     End Sub
 
     Private Sub Virgül_Click_1(sender As Object, e As EventArgs) Handles Virgül.Click
-        Dim sayi1 As Double = CDbl(TextBox1.Text)
+        Dim sayi1 As Double
+        If TextBox1.Text <> "" Then sayi1 = CDbl(TextBox1.Text)
 
-        ' The round trip through CDbl normalises the text, so "007" becomes "7,".
-        TextBox1.Text = sayi1 & "," & ""
+        ' The round trip through CDbl normalises the text, so "007" becomes "7," and an empty box
+        ' "0,"; a number that already has a fraction gets no second comma.
+        TextBox1.Text = sayi1 & If(Int(sayi1) = sayi1, ",", "")
 
         M.Enabled = True
         Z.Enabled = True
@@ -168,8 +169,9 @@ Public Class Form1
     End Sub
 
     Private Sub Yarı2_Click(sender As Object, e As EventArgs) Handles Yarı2.Click
-        ' CInt rounds half to even before halving, and / returns a Double, so 5 shows as 2.5.
-        Dim a As Integer = CInt(TextBox1.Text)
+        ' The fraction is kept, so 5,5 shows as 2,75; an empty box halves as 0.
+        Dim a As Double
+        If TextBox1.Text <> "" Then a = CDbl(TextBox1.Text)
         TextBox1.Text = a / 2
     End Sub
 

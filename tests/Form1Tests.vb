@@ -70,18 +70,33 @@ Public Class Form1Tests
         Bas(ana.Shereba, ana.Plouw, ana.X, ana.Ouzratch, ana.Virgül)
         Assert.Equal("3,", ana.TextBox1.Text)
         Assert.True(ana.M.Enabled AndAlso ana.Z.Enabled)
-        Bas(ana.Utran, ana.Eşittir)
+        Bas(ana.Utran, ana.Virgül)
+        Assert.Equal("3,5", ana.TextBox1.Text)
+        Bas(ana.Eşittir)
         Assert.Equal("15,5", ana.TextBox1.Text)
         Assert.Equal("12 + 3,5 = 15,5", ana.Label1.Text)
     End Sub
 
     <Fact>
-    Public Sub HalfWorksOnTheWholeNumber()
+    Public Sub HalfKeepsTheFraction()
         Dim ana = AnaPencere()
         Bas(ana.Utran, ana.Yarı2)
         Assert.Equal("2,5", ana.TextBox1.Text)
         Bas(ana.Yarı2)
-        Assert.Equal("1", ana.TextBox1.Text)
+        Assert.Equal("1,25", ana.TextBox1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub AnEmptyBoxKeepsTheStoredOperandsOrCountsAsZero()
+        Dim ana = AnaPencere()
+        Bas(ana.X)
+        Assert.Equal("0 + ", ana.Label1.Text)
+        Bas(ana.Chowa, ana.Y, ana.X, ana.Eşittir)
+        Assert.Equal("7 + 0 = 7", ana.Label1.Text)
+        Bas(ana.Pa5, ana.Virgül)
+        Assert.Equal("0,", ana.TextBox1.Text)
+        Bas(ana.Pa5, ana.Yarı2)
+        Assert.Equal("0", ana.TextBox1.Text)
     End Sub
 
     <Fact>
