@@ -23,28 +23,28 @@ Partial Class Form1
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
-        Me.Shereba = New System.Windows.Forms.Button()
-        Me.Plouw = New System.Windows.Forms.Button()
-        Me.Ouzratch = New System.Windows.Forms.Button()
-        Me.İllevas = New System.Windows.Forms.Button()
-        Me.Utran = New System.Windows.Forms.Button()
-        Me.Avaxa = New System.Windows.Forms.Button()
-        Me.Ehtevge = New System.Windows.Forms.Button()
-        Me.Chowa = New System.Windows.Forms.Button()
-        Me.Huo = New System.Windows.Forms.Button()
-        Me.Zerox = New System.Windows.Forms.Button()
+        Me.Bir = New System.Windows.Forms.Button()
+        Me.İki = New System.Windows.Forms.Button()
+        Me.Üç = New System.Windows.Forms.Button()
+        Me.Dört = New System.Windows.Forms.Button()
+        Me.Beş = New System.Windows.Forms.Button()
+        Me.Altı = New System.Windows.Forms.Button()
+        Me.Sekiz = New System.Windows.Forms.Button()
+        Me.Yedi = New System.Windows.Forms.Button()
+        Me.Dokuz = New System.Windows.Forms.Button()
+        Me.Sıfır = New System.Windows.Forms.Button()
         Me.Virgül = New System.Windows.Forms.Button()
         Me.Yarı2 = New System.Windows.Forms.Button()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
-        Me.X = New System.Windows.Forms.Button()
-        Me.Y = New System.Windows.Forms.Button()
-        Me.M = New System.Windows.Forms.Button()
-        Me.Z = New System.Windows.Forms.Button()
+        Me.Artı = New System.Windows.Forms.Button()
+        Me.Eksi = New System.Windows.Forms.Button()
+        Me.Çarpı = New System.Windows.Forms.Button()
+        Me.Bölme = New System.Windows.Forms.Button()
         Me.Pi = New System.Windows.Forms.Button()
-        Me.Bef4 = New System.Windows.Forms.Button()
-        Me.Bef3 = New System.Windows.Forms.Button()
+        Me.Temalar = New System.Windows.Forms.Button()
+        Me.Yardım = New System.Windows.Forms.Button()
         Me.Eşittir = New System.Windows.Forms.Button()
-        Me.Pa5 = New System.Windows.Forms.Button()
+        Me.Sil = New System.Windows.Forms.Button()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.ToolStrip1 = New System.Windows.Forms.ToolStrip()
         Me.ToolStripButton2 = New System.Windows.Forms.ToolStripButton()
@@ -52,116 +52,116 @@ Partial Class Form1
         Me.ToolStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
-        'Shereba
+        'Bir
         '
-        Me.Shereba.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.Shereba.ForeColor = System.Drawing.Color.Black
-        Me.Shereba.Location = New System.Drawing.Point(25, 153)
-        Me.Shereba.Name = "Shereba"
-        Me.Shereba.Size = New System.Drawing.Size(93, 80)
-        Me.Shereba.TabIndex = 0
-        Me.Shereba.Text = "1"
-        Me.Shereba.UseVisualStyleBackColor = True
+        Me.Bir.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Bir.ForeColor = System.Drawing.Color.Black
+        Me.Bir.Location = New System.Drawing.Point(25, 153)
+        Me.Bir.Name = "Bir"
+        Me.Bir.Size = New System.Drawing.Size(93, 80)
+        Me.Bir.TabIndex = 0
+        Me.Bir.Text = "1"
+        Me.Bir.UseVisualStyleBackColor = True
         '
-        'Plouw
+        'İki
         '
-        Me.Plouw.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.Plouw.ForeColor = System.Drawing.Color.Black
-        Me.Plouw.Location = New System.Drawing.Point(124, 153)
-        Me.Plouw.Name = "Plouw"
-        Me.Plouw.Size = New System.Drawing.Size(93, 80)
-        Me.Plouw.TabIndex = 1
-        Me.Plouw.Text = "2"
-        Me.Plouw.UseVisualStyleBackColor = True
+        Me.İki.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.İki.ForeColor = System.Drawing.Color.Black
+        Me.İki.Location = New System.Drawing.Point(124, 153)
+        Me.İki.Name = "İki"
+        Me.İki.Size = New System.Drawing.Size(93, 80)
+        Me.İki.TabIndex = 1
+        Me.İki.Text = "2"
+        Me.İki.UseVisualStyleBackColor = True
         '
-        'Ouzratch
+        'Üç
         '
-        Me.Ouzratch.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.Ouzratch.ForeColor = System.Drawing.Color.Black
-        Me.Ouzratch.Location = New System.Drawing.Point(223, 153)
-        Me.Ouzratch.Name = "Ouzratch"
-        Me.Ouzratch.Size = New System.Drawing.Size(93, 80)
-        Me.Ouzratch.TabIndex = 2
-        Me.Ouzratch.Text = "3"
-        Me.Ouzratch.UseVisualStyleBackColor = True
+        Me.Üç.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Üç.ForeColor = System.Drawing.Color.Black
+        Me.Üç.Location = New System.Drawing.Point(223, 153)
+        Me.Üç.Name = "Üç"
+        Me.Üç.Size = New System.Drawing.Size(93, 80)
+        Me.Üç.TabIndex = 2
+        Me.Üç.Text = "3"
+        Me.Üç.UseVisualStyleBackColor = True
         '
-        'İllevas
+        'Dört
         '
-        Me.İllevas.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.İllevas.ForeColor = System.Drawing.Color.Black
-        Me.İllevas.Location = New System.Drawing.Point(25, 239)
-        Me.İllevas.Name = "İllevas"
-        Me.İllevas.Size = New System.Drawing.Size(93, 80)
-        Me.İllevas.TabIndex = 3
-        Me.İllevas.Text = "4"
-        Me.İllevas.UseVisualStyleBackColor = True
+        Me.Dört.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Dört.ForeColor = System.Drawing.Color.Black
+        Me.Dört.Location = New System.Drawing.Point(25, 239)
+        Me.Dört.Name = "Dört"
+        Me.Dört.Size = New System.Drawing.Size(93, 80)
+        Me.Dört.TabIndex = 3
+        Me.Dört.Text = "4"
+        Me.Dört.UseVisualStyleBackColor = True
         '
-        'Utran
+        'Beş
         '
-        Me.Utran.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.Utran.ForeColor = System.Drawing.Color.Black
-        Me.Utran.Location = New System.Drawing.Point(124, 239)
-        Me.Utran.Name = "Utran"
-        Me.Utran.Size = New System.Drawing.Size(93, 80)
-        Me.Utran.TabIndex = 4
-        Me.Utran.Text = "5"
-        Me.Utran.UseVisualStyleBackColor = True
+        Me.Beş.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Beş.ForeColor = System.Drawing.Color.Black
+        Me.Beş.Location = New System.Drawing.Point(124, 239)
+        Me.Beş.Name = "Beş"
+        Me.Beş.Size = New System.Drawing.Size(93, 80)
+        Me.Beş.TabIndex = 4
+        Me.Beş.Text = "5"
+        Me.Beş.UseVisualStyleBackColor = True
         '
-        'Avaxa
+        'Altı
         '
-        Me.Avaxa.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.Avaxa.ForeColor = System.Drawing.Color.Black
-        Me.Avaxa.Location = New System.Drawing.Point(223, 239)
-        Me.Avaxa.Name = "Avaxa"
-        Me.Avaxa.Size = New System.Drawing.Size(93, 80)
-        Me.Avaxa.TabIndex = 5
-        Me.Avaxa.Text = "6"
-        Me.Avaxa.UseVisualStyleBackColor = True
+        Me.Altı.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Altı.ForeColor = System.Drawing.Color.Black
+        Me.Altı.Location = New System.Drawing.Point(223, 239)
+        Me.Altı.Name = "Altı"
+        Me.Altı.Size = New System.Drawing.Size(93, 80)
+        Me.Altı.TabIndex = 5
+        Me.Altı.Text = "6"
+        Me.Altı.UseVisualStyleBackColor = True
         '
-        'Ehtevge
+        'Sekiz
         '
-        Me.Ehtevge.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.Ehtevge.ForeColor = System.Drawing.Color.Black
-        Me.Ehtevge.Location = New System.Drawing.Point(124, 325)
-        Me.Ehtevge.Name = "Ehtevge"
-        Me.Ehtevge.Size = New System.Drawing.Size(93, 80)
-        Me.Ehtevge.TabIndex = 6
-        Me.Ehtevge.Text = "8"
-        Me.Ehtevge.UseVisualStyleBackColor = True
+        Me.Sekiz.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Sekiz.ForeColor = System.Drawing.Color.Black
+        Me.Sekiz.Location = New System.Drawing.Point(124, 325)
+        Me.Sekiz.Name = "Sekiz"
+        Me.Sekiz.Size = New System.Drawing.Size(93, 80)
+        Me.Sekiz.TabIndex = 6
+        Me.Sekiz.Text = "8"
+        Me.Sekiz.UseVisualStyleBackColor = True
         '
-        'Chowa
+        'Yedi
         '
-        Me.Chowa.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.Chowa.ForeColor = System.Drawing.Color.Black
-        Me.Chowa.Location = New System.Drawing.Point(25, 325)
-        Me.Chowa.Name = "Chowa"
-        Me.Chowa.Size = New System.Drawing.Size(93, 80)
-        Me.Chowa.TabIndex = 7
-        Me.Chowa.Text = "7"
-        Me.Chowa.UseVisualStyleBackColor = True
+        Me.Yedi.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Yedi.ForeColor = System.Drawing.Color.Black
+        Me.Yedi.Location = New System.Drawing.Point(25, 325)
+        Me.Yedi.Name = "Yedi"
+        Me.Yedi.Size = New System.Drawing.Size(93, 80)
+        Me.Yedi.TabIndex = 7
+        Me.Yedi.Text = "7"
+        Me.Yedi.UseVisualStyleBackColor = True
         '
-        'Huo
+        'Dokuz
         '
-        Me.Huo.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.Huo.ForeColor = System.Drawing.Color.Black
-        Me.Huo.Location = New System.Drawing.Point(223, 325)
-        Me.Huo.Name = "Huo"
-        Me.Huo.Size = New System.Drawing.Size(93, 80)
-        Me.Huo.TabIndex = 8
-        Me.Huo.Text = "9"
-        Me.Huo.UseVisualStyleBackColor = True
+        Me.Dokuz.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Dokuz.ForeColor = System.Drawing.Color.Black
+        Me.Dokuz.Location = New System.Drawing.Point(223, 325)
+        Me.Dokuz.Name = "Dokuz"
+        Me.Dokuz.Size = New System.Drawing.Size(93, 80)
+        Me.Dokuz.TabIndex = 8
+        Me.Dokuz.Text = "9"
+        Me.Dokuz.UseVisualStyleBackColor = True
         '
-        'Zerox
+        'Sıfır
         '
-        Me.Zerox.AutoSize = True
-        Me.Zerox.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.Zerox.ForeColor = System.Drawing.Color.Black
-        Me.Zerox.Location = New System.Drawing.Point(124, 411)
-        Me.Zerox.Name = "Zerox"
-        Me.Zerox.Size = New System.Drawing.Size(93, 99)
-        Me.Zerox.TabIndex = 9
-        Me.Zerox.Text = "0"
-        Me.Zerox.UseVisualStyleBackColor = True
+        Me.Sıfır.AutoSize = True
+        Me.Sıfır.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Sıfır.ForeColor = System.Drawing.Color.Black
+        Me.Sıfır.Location = New System.Drawing.Point(124, 411)
+        Me.Sıfır.Name = "Sıfır"
+        Me.Sıfır.Size = New System.Drawing.Size(93, 99)
+        Me.Sıfır.TabIndex = 9
+        Me.Sıfır.Text = "0"
+        Me.Sıfır.UseVisualStyleBackColor = True
         '
         'Virgül
         '
@@ -192,49 +192,49 @@ Partial Class Form1
         Me.TextBox1.Size = New System.Drawing.Size(291, 20)
         Me.TextBox1.TabIndex = 13
         '
-        'X
+        'Artı
         '
-        Me.X.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.X.ForeColor = System.Drawing.Color.Black
-        Me.X.Location = New System.Drawing.Point(443, 153)
-        Me.X.Name = "X"
-        Me.X.Size = New System.Drawing.Size(111, 100)
-        Me.X.TabIndex = 14
-        Me.X.Text = "+"
-        Me.X.UseVisualStyleBackColor = True
+        Me.Artı.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Artı.ForeColor = System.Drawing.Color.Black
+        Me.Artı.Location = New System.Drawing.Point(443, 153)
+        Me.Artı.Name = "Artı"
+        Me.Artı.Size = New System.Drawing.Size(111, 100)
+        Me.Artı.TabIndex = 14
+        Me.Artı.Text = "+"
+        Me.Artı.UseVisualStyleBackColor = True
         '
-        'Y
+        'Eksi
         '
-        Me.Y.Font = New System.Drawing.Font("Microsoft Sans Serif", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.Y.ForeColor = System.Drawing.Color.Black
-        Me.Y.Location = New System.Drawing.Point(560, 153)
-        Me.Y.Name = "Y"
-        Me.Y.Size = New System.Drawing.Size(111, 100)
-        Me.Y.TabIndex = 15
-        Me.Y.Text = "-"
-        Me.Y.UseVisualStyleBackColor = True
+        Me.Eksi.Font = New System.Drawing.Font("Microsoft Sans Serif", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Eksi.ForeColor = System.Drawing.Color.Black
+        Me.Eksi.Location = New System.Drawing.Point(560, 153)
+        Me.Eksi.Name = "Eksi"
+        Me.Eksi.Size = New System.Drawing.Size(111, 100)
+        Me.Eksi.TabIndex = 15
+        Me.Eksi.Text = "-"
+        Me.Eksi.UseVisualStyleBackColor = True
         '
-        'M
+        'Çarpı
         '
-        Me.M.Font = New System.Drawing.Font("Microsoft Sans Serif", 26.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.M.ForeColor = System.Drawing.Color.Black
-        Me.M.Location = New System.Drawing.Point(443, 259)
-        Me.M.Name = "M"
-        Me.M.Size = New System.Drawing.Size(111, 100)
-        Me.M.TabIndex = 16
-        Me.M.Text = "*"
-        Me.M.UseVisualStyleBackColor = True
+        Me.Çarpı.Font = New System.Drawing.Font("Microsoft Sans Serif", 26.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Çarpı.ForeColor = System.Drawing.Color.Black
+        Me.Çarpı.Location = New System.Drawing.Point(443, 259)
+        Me.Çarpı.Name = "Çarpı"
+        Me.Çarpı.Size = New System.Drawing.Size(111, 100)
+        Me.Çarpı.TabIndex = 16
+        Me.Çarpı.Text = "*"
+        Me.Çarpı.UseVisualStyleBackColor = True
         '
-        'Z
+        'Bölme
         '
-        Me.Z.Font = New System.Drawing.Font("Microsoft Sans Serif", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.Z.ForeColor = System.Drawing.Color.Black
-        Me.Z.Location = New System.Drawing.Point(560, 259)
-        Me.Z.Name = "Z"
-        Me.Z.Size = New System.Drawing.Size(111, 100)
-        Me.Z.TabIndex = 16
-        Me.Z.Text = "/"
-        Me.Z.UseVisualStyleBackColor = True
+        Me.Bölme.Font = New System.Drawing.Font("Microsoft Sans Serif", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Bölme.ForeColor = System.Drawing.Color.Black
+        Me.Bölme.Location = New System.Drawing.Point(560, 259)
+        Me.Bölme.Name = "Bölme"
+        Me.Bölme.Size = New System.Drawing.Size(111, 100)
+        Me.Bölme.TabIndex = 16
+        Me.Bölme.Text = "/"
+        Me.Bölme.UseVisualStyleBackColor = True
         '
         'Pi
         '
@@ -247,28 +247,28 @@ Partial Class Form1
         Me.Pi.Text = "π(Pi)"
         Me.Pi.UseVisualStyleBackColor = True
         '
-        'Bef4
+        'Temalar
         '
-        Me.Bef4.BackColor = System.Drawing.Color.White
-        Me.Bef4.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.Bef4.ForeColor = System.Drawing.Color.Black
-        Me.Bef4.Location = New System.Drawing.Point(434, 28)
-        Me.Bef4.Name = "Bef4"
-        Me.Bef4.Size = New System.Drawing.Size(111, 43)
-        Me.Bef4.TabIndex = 18
-        Me.Bef4.Text = "Temalar"
-        Me.Bef4.UseVisualStyleBackColor = False
+        Me.Temalar.BackColor = System.Drawing.Color.White
+        Me.Temalar.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Temalar.ForeColor = System.Drawing.Color.Black
+        Me.Temalar.Location = New System.Drawing.Point(434, 28)
+        Me.Temalar.Name = "Temalar"
+        Me.Temalar.Size = New System.Drawing.Size(111, 43)
+        Me.Temalar.TabIndex = 18
+        Me.Temalar.Text = "Temalar"
+        Me.Temalar.UseVisualStyleBackColor = False
         '
-        'Bef3
+        'Yardım
         '
-        Me.Bef3.Font = New System.Drawing.Font("Ubuntu", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.Bef3.ForeColor = System.Drawing.Color.Black
-        Me.Bef3.Location = New System.Drawing.Point(560, 28)
-        Me.Bef3.Name = "Bef3"
-        Me.Bef3.Size = New System.Drawing.Size(111, 43)
-        Me.Bef3.TabIndex = 19
-        Me.Bef3.Text = "Yardım"
-        Me.Bef3.UseVisualStyleBackColor = True
+        Me.Yardım.Font = New System.Drawing.Font("Ubuntu", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Yardım.ForeColor = System.Drawing.Color.Black
+        Me.Yardım.Location = New System.Drawing.Point(560, 28)
+        Me.Yardım.Name = "Yardım"
+        Me.Yardım.Size = New System.Drawing.Size(111, 43)
+        Me.Yardım.TabIndex = 19
+        Me.Yardım.Text = "Yardım"
+        Me.Yardım.UseVisualStyleBackColor = True
         '
         'Eşittir
         '
@@ -282,17 +282,17 @@ Partial Class Form1
         Me.Eşittir.Text = "="
         Me.Eşittir.UseVisualStyleBackColor = True
         '
-        'Pa5
+        'Sil
         '
-        Me.Pa5.AutoSize = True
-        Me.Pa5.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.Pa5.ForeColor = System.Drawing.Color.Black
-        Me.Pa5.Location = New System.Drawing.Point(35, 532)
-        Me.Pa5.Name = "Pa5"
-        Me.Pa5.Size = New System.Drawing.Size(265, 65)
-        Me.Pa5.TabIndex = 21
-        Me.Pa5.Text = "Sil"
-        Me.Pa5.UseVisualStyleBackColor = True
+        Me.Sil.AutoSize = True
+        Me.Sil.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Sil.ForeColor = System.Drawing.Color.Black
+        Me.Sil.Location = New System.Drawing.Point(35, 532)
+        Me.Sil.Name = "Sil"
+        Me.Sil.Size = New System.Drawing.Size(265, 65)
+        Me.Sil.TabIndex = 21
+        Me.Sil.Text = "Sil"
+        Me.Sil.UseVisualStyleBackColor = True
         '
         'Label1
         '
@@ -346,28 +346,28 @@ Partial Class Form1
         Me.ClientSize = New System.Drawing.Size(762, 689)
         Me.Controls.Add(Me.ToolStrip1)
         Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.Pa5)
+        Me.Controls.Add(Me.Sil)
         Me.Controls.Add(Me.Eşittir)
-        Me.Controls.Add(Me.Bef3)
-        Me.Controls.Add(Me.Bef4)
+        Me.Controls.Add(Me.Yardım)
+        Me.Controls.Add(Me.Temalar)
         Me.Controls.Add(Me.Pi)
-        Me.Controls.Add(Me.Z)
-        Me.Controls.Add(Me.M)
-        Me.Controls.Add(Me.Y)
-        Me.Controls.Add(Me.X)
+        Me.Controls.Add(Me.Bölme)
+        Me.Controls.Add(Me.Çarpı)
+        Me.Controls.Add(Me.Eksi)
+        Me.Controls.Add(Me.Artı)
         Me.Controls.Add(Me.TextBox1)
         Me.Controls.Add(Me.Yarı2)
         Me.Controls.Add(Me.Virgül)
-        Me.Controls.Add(Me.Zerox)
-        Me.Controls.Add(Me.Huo)
-        Me.Controls.Add(Me.Chowa)
-        Me.Controls.Add(Me.Ehtevge)
-        Me.Controls.Add(Me.Avaxa)
-        Me.Controls.Add(Me.Utran)
-        Me.Controls.Add(Me.İllevas)
-        Me.Controls.Add(Me.Ouzratch)
-        Me.Controls.Add(Me.Plouw)
-        Me.Controls.Add(Me.Shereba)
+        Me.Controls.Add(Me.Sıfır)
+        Me.Controls.Add(Me.Dokuz)
+        Me.Controls.Add(Me.Yedi)
+        Me.Controls.Add(Me.Sekiz)
+        Me.Controls.Add(Me.Altı)
+        Me.Controls.Add(Me.Beş)
+        Me.Controls.Add(Me.Dört)
+        Me.Controls.Add(Me.Üç)
+        Me.Controls.Add(Me.İki)
+        Me.Controls.Add(Me.Bir)
         Me.Cursor = System.Windows.Forms.Cursors.Arrow
         Me.ForeColor = System.Drawing.Color.Transparent
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
@@ -383,28 +383,28 @@ Partial Class Form1
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents Shereba As Button
-    Friend WithEvents Plouw As Button
-    Friend WithEvents Ouzratch As Button
-    Friend WithEvents İllevas As Button
-    Friend WithEvents Utran As Button
-    Friend WithEvents Avaxa As Button
-    Friend WithEvents Ehtevge As Button
-    Friend WithEvents Chowa As Button
-    Friend WithEvents Huo As Button
-    Friend WithEvents Zerox As Button
+    Friend WithEvents Bir As Button
+    Friend WithEvents İki As Button
+    Friend WithEvents Üç As Button
+    Friend WithEvents Dört As Button
+    Friend WithEvents Beş As Button
+    Friend WithEvents Altı As Button
+    Friend WithEvents Sekiz As Button
+    Friend WithEvents Yedi As Button
+    Friend WithEvents Dokuz As Button
+    Friend WithEvents Sıfır As Button
     Friend WithEvents Virgül As Button
     Friend WithEvents Yarı2 As Button
     Friend WithEvents TextBox1 As TextBox
-    Friend WithEvents X As Button
-    Friend WithEvents Y As Button
-    Friend WithEvents M As Button
-    Friend WithEvents Z As Button
+    Friend WithEvents Artı As Button
+    Friend WithEvents Eksi As Button
+    Friend WithEvents Çarpı As Button
+    Friend WithEvents Bölme As Button
     Friend WithEvents Pi As Button
-    Friend WithEvents Bef4 As Button
-    Friend WithEvents Bef3 As Button
+    Friend WithEvents Temalar As Button
+    Friend WithEvents Yardım As Button
     Friend WithEvents Eşittir As Button
-    Friend WithEvents Pa5 As Button
+    Friend WithEvents Sil As Button
     Friend WithEvents Label1 As Label
     Friend WithEvents ToolStrip1 As ToolStrip
     Friend WithEvents ToolStripButton1 As ToolStripButton

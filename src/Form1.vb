@@ -6,7 +6,7 @@ Public Class Form1
     ''' A lone "0" is replaced so no leading zero builds up. The other digit buttons follow the same
     ''' rule.
     ''' </summary>
-    Private Sub Shereba_Click(sender As Object, e As EventArgs) Handles Shereba.Click
+    Private Sub Bir_Click(sender As Object, e As EventArgs) Handles Bir.Click
         If TextBox1.Text = "0" Then
             TextBox1.Text = "1"
         Else
@@ -14,7 +14,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub Plouw_Click(sender As Object, e As EventArgs) Handles Plouw.Click
+    Private Sub İki_Click(sender As Object, e As EventArgs) Handles İki.Click
         If TextBox1.Text = "0" Then
             TextBox1.Text = "2"
         Else
@@ -22,7 +22,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub Ouzratch_Click(sender As Object, e As EventArgs) Handles Ouzratch.Click
+    Private Sub Üç_Click(sender As Object, e As EventArgs) Handles Üç.Click
         If TextBox1.Text = "0" Then
             TextBox1.Text = "3"
         Else
@@ -30,7 +30,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub İllevas_Click(sender As Object, e As EventArgs) Handles İllevas.Click
+    Private Sub Dört_Click(sender As Object, e As EventArgs) Handles Dört.Click
         If TextBox1.Text = "0" Then
             TextBox1.Text = "4"
         Else
@@ -38,7 +38,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub Utran_Click(sender As Object, e As EventArgs) Handles Utran.Click
+    Private Sub Beş_Click(sender As Object, e As EventArgs) Handles Beş.Click
         If TextBox1.Text = "0" Then
             TextBox1.Text = "5"
         Else
@@ -46,7 +46,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub Avaxa_Click(sender As Object, e As EventArgs) Handles Avaxa.Click
+    Private Sub Altı_Click(sender As Object, e As EventArgs) Handles Altı.Click
         If TextBox1.Text = "0" Then
             TextBox1.Text = "6"
         Else
@@ -54,7 +54,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub Chowa_Click(sender As Object, e As EventArgs) Handles Chowa.Click
+    Private Sub Yedi_Click(sender As Object, e As EventArgs) Handles Yedi.Click
         If TextBox1.Text = "0" Then
             TextBox1.Text = "7"
         Else
@@ -62,7 +62,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub Ehtevge_Click(sender As Object, e As EventArgs) Handles Ehtevge.Click
+    Private Sub Sekiz_Click(sender As Object, e As EventArgs) Handles Sekiz.Click
         If TextBox1.Text = "0" Then
             TextBox1.Text = "8"
         Else
@@ -70,7 +70,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub X_Click(sender As Object, e As EventArgs) Handles X.Click
+    Private Sub Artı_Click(sender As Object, e As EventArgs) Handles Artı.Click
         isaret = "arti"
         ' An empty box, such as the one left by a previous operator press, keeps the first operand.
         If TextBox1.Text <> "" Then sayi1 = CDbl(TextBox1.Text)
@@ -78,44 +78,44 @@ Public Class Form1
 
         TextBox1.Text = ""
         ' Only * and / are locked until = or the comma button is pressed; + and - stay usable.
-        M.Enabled = False
-        Z.Enabled = False
+        Çarpı.Enabled = False
+        Bölme.Enabled = False
     End Sub
 
-    Private Sub Y_Click_1(sender As Object, e As EventArgs) Handles Y.Click
+    Private Sub Eksi_Click(sender As Object, e As EventArgs) Handles Eksi.Click
         isaret = "eksi"
         If TextBox1.Text <> "" Then sayi1 = CDbl(TextBox1.Text)
         Label1.Text = sayi1 & " - "
 
         TextBox1.Text = ""
-        M.Enabled = False
-        Z.Enabled = False
+        Çarpı.Enabled = False
+        Bölme.Enabled = False
 
     End Sub
 
-    Private Sub M_Click_1(sender As Object, e As EventArgs) Handles M.Click
+    Private Sub Çarpı_Click(sender As Object, e As EventArgs) Handles Çarpı.Click
         isaret = "çarpı"
         If TextBox1.Text <> "" Then sayi1 = CDbl(TextBox1.Text)
         Label1.Text = sayi1 & " * "
 
         TextBox1.Text = ""
-        M.Enabled = False
-        Z.Enabled = False
+        Çarpı.Enabled = False
+        Bölme.Enabled = False
     End Sub
 
-    Private Sub Z_Click_1(sender As Object, e As EventArgs) Handles Z.Click
+    Private Sub Bölme_Click(sender As Object, e As EventArgs) Handles Bölme.Click
         isaret = "bölme"
         If TextBox1.Text <> "" Then sayi1 = CDbl(TextBox1.Text)
         Label1.Text = sayi1 & " / "
 
         TextBox1.Text = ""
-        M.Enabled = False
-        Z.Enabled = False
+        Çarpı.Enabled = False
+        Bölme.Enabled = False
     End Sub
 
     Private Sub Eşittir_Click(sender As Object, e As EventArgs) Handles Eşittir.Click
-        M.Enabled = True
-        Z.Enabled = True
+        Çarpı.Enabled = True
+        Bölme.Enabled = True
 
         If TextBox1.Text <> "" Then sayi2 = CDbl(TextBox1.Text)
 
@@ -151,7 +151,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Virgül_Click_1(sender As Object, e As EventArgs) Handles Virgül.Click
+    Private Sub Virgül_Click(sender As Object, e As EventArgs) Handles Virgül.Click
         Dim sayi1 As Double
         If TextBox1.Text <> "" Then sayi1 = CDbl(TextBox1.Text)
 
@@ -159,8 +159,8 @@ Public Class Form1
         ' "0,"; a number that already has a fraction gets no second comma.
         TextBox1.Text = sayi1 & If(Int(sayi1) = sayi1, ",", "")
 
-        M.Enabled = True
-        Z.Enabled = True
+        Çarpı.Enabled = True
+        Bölme.Enabled = True
 
     End Sub
 
@@ -182,7 +182,7 @@ Public Class Form1
     ''' <summary>
     ''' isaret is kept, so pressing = after clearing repeats the last operation.
     ''' </summary>
-    Private Sub Pa5_Click(sender As Object, e As EventArgs) Handles Pa5.Click
+    Private Sub Sil_Click(sender As Object, e As EventArgs) Handles Sil.Click
         TextBox1.Text = ""
         sayi1 = 0
         Label1.Text = ""
@@ -192,15 +192,15 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Bef4_Click(sender As Object, e As EventArgs) Handles Bef4.Click
+    Private Sub Temalar_Click(sender As Object, e As EventArgs) Handles Temalar.Click
         Form2.Show()
     End Sub
 
-    Private Sub Bef3_Click(sender As Object, e As EventArgs) Handles Bef3.Click
+    Private Sub Yardım_Click(sender As Object, e As EventArgs) Handles Yardım.Click
         Form3.Show()
     End Sub
 
-    Private Sub Zerox_Click(sender As Object, e As EventArgs) Handles Zerox.Click
+    Private Sub Sıfır_Click(sender As Object, e As EventArgs) Handles Sıfır.Click
         If TextBox1.Text = "0" Then
             TextBox1.Text = "0"
         Else
@@ -236,7 +236,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Huo_Click(sender As Object, e As EventArgs) Handles Huo.Click
+    Private Sub Dokuz_Click(sender As Object, e As EventArgs) Handles Dokuz.Click
         If TextBox1.Text = "0" Then
             TextBox1.Text = "9"
         Else

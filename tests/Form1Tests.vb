@@ -30,7 +30,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub EachDigitReplacesALoneZeroThenAppends()
         Dim ana = AnaPencere()
-        Dim rakamlar = {ana.Zerox, ana.Shereba, ana.Plouw, ana.Ouzratch, ana.İllevas, ana.Utran, ana.Avaxa, ana.Chowa, ana.Ehtevge, ana.Huo}
+        Dim rakamlar = {ana.Sıfır, ana.Bir, ana.İki, ana.Üç, ana.Dört, ana.Beş, ana.Altı, ana.Yedi, ana.Sekiz, ana.Dokuz}
         For rakam = 0 To 9
             ana.TextBox1.Text = "0"
             Bas(rakamlar(rakam), rakamlar(rakam))
@@ -41,17 +41,17 @@ Public Class Form1Tests
     <Fact>
     Public Sub OperatorsShowTheSumAndKeepTheResultForTheNext()
         Dim ana = AnaPencere()
-        Bas(ana.Chowa, ana.Y, ana.Plouw)
-        Assert.False(ana.M.Enabled OrElse ana.Z.Enabled)
-        Assert.True(ana.X.Enabled AndAlso ana.Y.Enabled)
+        Bas(ana.Yedi, ana.Eksi, ana.İki)
+        Assert.False(ana.Çarpı.Enabled OrElse ana.Bölme.Enabled)
+        Assert.True(ana.Artı.Enabled AndAlso ana.Eksi.Enabled)
         Bas(ana.Eşittir)
         Assert.Equal("7 - 2 = 5", ana.Label1.Text)
-        Assert.True(ana.M.Enabled AndAlso ana.Z.Enabled)
-        Bas(ana.M, ana.Chowa, ana.Eşittir)
+        Assert.True(ana.Çarpı.Enabled AndAlso ana.Bölme.Enabled)
+        Bas(ana.Çarpı, ana.Yedi, ana.Eşittir)
         Assert.Equal("5 * 7 = 35", ana.Label1.Text)
-        Bas(ana.Z, ana.Plouw, ana.Eşittir)
+        Bas(ana.Bölme, ana.İki, ana.Eşittir)
         Assert.Equal("35 / 2 = 17,5" & vbCrLf & "Kalan: 1", ana.Label1.Text)
-        Bas(ana.X, ana.Utran, ana.Eşittir)
+        Bas(ana.Artı, ana.Beş, ana.Eşittir)
         Assert.Equal("17,5 + 5 = 22,5", ana.Label1.Text)
         Assert.Equal("22,5", ana.TextBox1.Text)
     End Sub
@@ -59,7 +59,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub DividingByZeroGivesInfinityAndNaN()
         Dim ana = AnaPencere()
-        Bas(ana.Chowa, ana.Z, ana.Zerox, ana.Eşittir)
+        Bas(ana.Yedi, ana.Bölme, ana.Sıfır, ana.Eşittir)
         Assert.Equal(CStr(Double.PositiveInfinity), ana.TextBox1.Text)
         Assert.Equal("7 / 0 = " & Double.PositiveInfinity & vbCrLf & "Kalan: " & Double.NaN, ana.Label1.Text)
     End Sub
@@ -67,10 +67,10 @@ Public Class Form1Tests
     <Fact>
     Public Sub CommaInTheSecondNumberKeepsTheFirstAndUnlocks()
         Dim ana = AnaPencere()
-        Bas(ana.Shereba, ana.Plouw, ana.X, ana.Ouzratch, ana.Virgül)
+        Bas(ana.Bir, ana.İki, ana.Artı, ana.Üç, ana.Virgül)
         Assert.Equal("3,", ana.TextBox1.Text)
-        Assert.True(ana.M.Enabled AndAlso ana.Z.Enabled)
-        Bas(ana.Utran, ana.Virgül)
+        Assert.True(ana.Çarpı.Enabled AndAlso ana.Bölme.Enabled)
+        Bas(ana.Beş, ana.Virgül)
         Assert.Equal("3,5", ana.TextBox1.Text)
         Bas(ana.Eşittir)
         Assert.Equal("15,5", ana.TextBox1.Text)
@@ -80,7 +80,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub HalfKeepsTheFraction()
         Dim ana = AnaPencere()
-        Bas(ana.Utran, ana.Yarı2)
+        Bas(ana.Beş, ana.Yarı2)
         Assert.Equal("2,5", ana.TextBox1.Text)
         Bas(ana.Yarı2)
         Assert.Equal("1,25", ana.TextBox1.Text)
@@ -89,13 +89,13 @@ Public Class Form1Tests
     <Fact>
     Public Sub AnEmptyBoxKeepsTheStoredOperandsOrCountsAsZero()
         Dim ana = AnaPencere()
-        Bas(ana.X)
+        Bas(ana.Artı)
         Assert.Equal("0 + ", ana.Label1.Text)
-        Bas(ana.Chowa, ana.Y, ana.X, ana.Eşittir)
+        Bas(ana.Yedi, ana.Eksi, ana.Artı, ana.Eşittir)
         Assert.Equal("7 + 0 = 7", ana.Label1.Text)
-        Bas(ana.Pa5, ana.Virgül)
+        Bas(ana.Sil, ana.Virgül)
         Assert.Equal("0,", ana.TextBox1.Text)
-        Bas(ana.Pa5, ana.Yarı2)
+        Bas(ana.Sil, ana.Yarı2)
         Assert.Equal("0", ana.TextBox1.Text)
     End Sub
 
@@ -109,10 +109,10 @@ Public Class Form1Tests
     <Fact>
     Public Sub SilClearsTheNumbersAndKeepsTheOperator()
         Dim ana = AnaPencere()
-        Bas(ana.Chowa, ana.X, ana.Plouw, ana.Eşittir, ana.Pa5)
+        Bas(ana.Yedi, ana.Artı, ana.İki, ana.Eşittir, ana.Sil)
         Assert.Equal("", ana.TextBox1.Text)
         Assert.Equal("", ana.Label1.Text)
-        Bas(ana.Utran, ana.Eşittir)
+        Bas(ana.Beş, ana.Eşittir)
         Assert.Equal("0 + 5 = 5", ana.Label1.Text)
     End Sub
 
@@ -140,7 +140,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub TemalarOpensThemesThatColourTheMainWindow()
         Dim ana = AnaPencere()
-        Bas(ana.Bef4)
+        Bas(ana.Temalar)
         Dim temalar = Fly_Hesap_Makine.My.MyProject.Forms.Form2
         Assert.True(temalar.Visible)
         Bas(temalar.Button2)
@@ -152,7 +152,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub YardimOpensTheHelpText()
         Dim ana = AnaPencere()
-        Bas(ana.Bef3)
+        Bas(ana.Yardım)
         Dim yardim = Fly_Hesap_Makine.My.MyProject.Forms.Form3
         Assert.True(yardim.Visible)
         Assert.Contains("Kalan", yardim.TextBox1.Text)
